@@ -39,8 +39,10 @@ Partial Friend Class SendFax
 	Private Sub CommandBRODOC1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandBRODOC1.Click
 		Dim iRet As Integer
 		
-		' s_ofnOPENFILE is shared by all five browse buttons. Only title and filter are set per
-		' dialog, so the other fields keep what the previous dialog left.
+		' s_ofnOPENFILE is shared by all five browse buttons. Title and filter are set per dialog,
+		' and lpstrFile gets a fresh 256-character buffer each time: the marshaller hands back only
+		' the chosen path, too small a buffer for a longer path next time.
+		s_ofnOPENFILE.lpstrFile = New String(Chr(0), 256)
 		s_ofnOPENFILE.lpstrTitle = "原稿１"
 		' The filter is description and pattern pairs separated by Chr(0); here one pair matching
 		' every file.
@@ -57,6 +59,7 @@ Partial Friend Class SendFax
 	Private Sub CommandBRODOC2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandBRODOC2.Click
 		Dim iRet As Integer
 		
+		s_ofnOPENFILE.lpstrFile = New String(Chr(0), 256)
 		s_ofnOPENFILE.lpstrTitle = "原稿２"
 		s_ofnOPENFILE.lpstrFilter = "すべてのファイル(*.*)" & Chr(0) & "*.*"
 		
@@ -69,6 +72,7 @@ Partial Friend Class SendFax
 	Private Sub CommandBRODOC3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandBRODOC3.Click
 		Dim iRet As Integer
 		
+		s_ofnOPENFILE.lpstrFile = New String(Chr(0), 256)
 		s_ofnOPENFILE.lpstrTitle = "原稿３"
 		s_ofnOPENFILE.lpstrFilter = "すべてのファイル(*.*)" & Chr(0) & "*.*"
 		
@@ -81,6 +85,7 @@ Partial Friend Class SendFax
 	Private Sub CommandBRODOC4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandBRODOC4.Click
 		Dim iRet As Integer
 		
+		s_ofnOPENFILE.lpstrFile = New String(Chr(0), 256)
 		s_ofnOPENFILE.lpstrTitle = "原稿４"
 		s_ofnOPENFILE.lpstrFilter = "すべてのファイル(*.*)" & Chr(0) & "*.*"
 		
@@ -93,6 +98,7 @@ Partial Friend Class SendFax
 	Private Sub CommandBROCOVER_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandBROCOVER.Click
 		Dim iRet As Integer
 		
+		s_ofnOPENFILE.lpstrFile = New String(Chr(0), 256)
 		s_ofnOPENFILE.lpstrTitle = "送付状"
 		' FilterプロパティにFilterにする情報を設定
 		s_ofnOPENFILE.lpstrFilter = "送付状(テキスト)ファイル(*.TXT)" & Chr(0) & "*.txt"
