@@ -122,8 +122,9 @@ Partial Friend Class SendFax
 				TextSENDNUM.Text = "1"
 		End Select
 		VScrollSENDNUM.Value = CShort(TextSENDNUM.Text)
-		' With 0 the shown number stays and the boxes are saved into the current slot.
-		VScrollSENDNUM_Change(0)
+		' A typed number switches recipients as the spin does: the boxes are saved into the current
+		' slot and the typed number's recipient is shown.
+		VScrollSENDNUM_Change(VScrollSENDNUM.Value)
 	End Sub
 	
 	''' <summary>
@@ -164,11 +165,11 @@ Partial Friend Class SendFax
 		' Else, and the values just read are written back.
 		If newScrollValue Then
 			TextSENDNUM.Text = newScrollValue
-			' This must stay after the line above. Setting TextSENDNUM.Text raises TextChanged,
-			' which re-enters this method with 0 and saves the boxes into the slot named by
-			' s_strCurSENDNUM. While that still holds the old number, the old recipient is saved
-			' again; swapping the two lines would copy the old recipient into the new slot. The
-			' Integer becomes the string "1" to "4" here, which matches the cases above.
+			' This must stay after the line above. Setting TextSENDNUM.Text to another number raises
+			' TextChanged, which re-enters this method with the same number and saves the boxes into
+			' the slot named by s_strCurSENDNUM. While that still holds the old number, the old
+			' recipient is saved again; swapping the two lines would copy the old recipient into the
+			' new slot. The Integer becomes the string "1" to "4" here, which matches the cases above.
 			s_strCurSENDNUM = newScrollValue
 		End If
 		
@@ -224,9 +225,9 @@ Partial Friend Class SendFax
 			Case ""
 				TextO_C_SETYEAR.Text = "1"
 			Case Else
-				' Out-of-range years fall back to 1, e.g. 0 or 10000 become "1". The replacement
-				' raises this handler again with a valid value.
-				If CDbl(TextO_C_SETYEAR.Text) >= 1 And CDbl(TextO_C_SETYEAR.Text) <= 9999 Then
+				' Out-of-range years and text that is not a number fall back to 1, e.g. 0, 10000
+				' or "x" become "1". The replacement raises this handler again with a valid value.
+				If IsNumeric(TextO_C_SETYEAR.Text) AndAlso CDbl(TextO_C_SETYEAR.Text) >= 1 AndAlso CDbl(TextO_C_SETYEAR.Text) <= 9999 Then
 				Else
 					TextO_C_SETYEAR.Text = "1"
 				End If
@@ -248,7 +249,7 @@ Partial Friend Class SendFax
 				TextO_C_SETMONTH.Text = "1"
 			Case Else
 				' For example, 13 becomes "1".
-				If CDbl(TextO_C_SETMONTH.Text) >= 1 And CDbl(TextO_C_SETMONTH.Text) <= 12 Then
+				If IsNumeric(TextO_C_SETMONTH.Text) AndAlso CDbl(TextO_C_SETMONTH.Text) >= 1 AndAlso CDbl(TextO_C_SETMONTH.Text) <= 12 Then
 				Else
 					TextO_C_SETMONTH.Text = "1"
 				End If
@@ -270,7 +271,7 @@ Partial Friend Class SendFax
 			Case Else
 				' Day is checked only against 1 to 31, not against the month, so 31 is kept for
 				' any month.
-				If CDbl(TextO_C_SETDAY.Text) >= 1 And CDbl(TextO_C_SETDAY.Text) <= 31 Then
+				If IsNumeric(TextO_C_SETDAY.Text) AndAlso CDbl(TextO_C_SETDAY.Text) >= 1 AndAlso CDbl(TextO_C_SETDAY.Text) <= 31 Then
 				Else
 					TextO_C_SETDAY.Text = "1"
 				End If
@@ -292,17 +293,19 @@ Partial Friend Class SendFax
 				' them.
 				TextO_C_SETHOUR.Text = "0"
 			Case Else
-				If CDbl(TextO_C_SETHOUR.Text) >= 0 And CDbl(TextO_C_SETHOUR.Text) <= 23 Then
+				If IsNumeric(TextO_C_SETHOUR.Text) AndAlso CDbl(TextO_C_SETHOUR.Text) >= 0 AndAlso CDbl(TextO_C_SETHOUR.Text) <= 23 Then
 				Else
 					TextO_C_SETHOUR.Text = "0"
 				End If
 		End Select
 		VScrollO_C_UDHOUR.Value = CShort(TextO_C_SETHOUR.Text)
-		VScrollO_C_UDHOUR_Change(0)
+		VScrollO_C_UDHOUR_Change(VScrollO_C_UDHOUR.Value)
 	End Sub
 	
 	Private Sub VScrollO_C_UDHOUR_Change(ByVal newScrollValue As Integer)
-		If newScrollValue Then
+		' 0 is a valid hour, so the text is written whenever it shows another number, and a typed
+		' "02" stays as it is.
+		If newScrollValue <> Val(TextO_C_SETHOUR.Text) Then
 			TextO_C_SETHOUR.Text = newScrollValue
 		End If
 	End Sub
@@ -312,17 +315,17 @@ Partial Friend Class SendFax
 			Case ""
 				TextO_C_SETMINUTE.Text = "0"
 			Case Else
-				If CDbl(TextO_C_SETMINUTE.Text) >= 0 And CDbl(TextO_C_SETMINUTE.Text) <= 59 Then
+				If IsNumeric(TextO_C_SETMINUTE.Text) AndAlso CDbl(TextO_C_SETMINUTE.Text) >= 0 AndAlso CDbl(TextO_C_SETMINUTE.Text) <= 59 Then
 				Else
 					TextO_C_SETMINUTE.Text = "0"
 				End If
 		End Select
 		VScrollO_C_UDMINUTE.Value = CShort(TextO_C_SETMINUTE.Text)
-		VScrollO_C_UDMINUTE_Change(0)
+		VScrollO_C_UDMINUTE_Change(VScrollO_C_UDMINUTE.Value)
 	End Sub
 	
 	Private Sub VScrollO_C_UDMINUTE_Change(ByVal newScrollValue As Integer)
-		If newScrollValue Then
+		If newScrollValue <> Val(TextO_C_SETMINUTE.Text) Then
 			TextO_C_SETMINUTE.Text = newScrollValue
 		End If
 	End Sub

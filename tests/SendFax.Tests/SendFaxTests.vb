@@ -101,6 +101,13 @@ Public Class SendFaxTests
 
         Spin(form, 2)
         Assert.Equal("0622222222", form.TextFAX.Text)
+
+        ' A number typed into the box switches recipients as the spin does.
+        form.TextFAX.Text = "0633333333"
+        form.TextSENDNUM.Text = "1"
+        Assert.Equal("0311111111", form.TextFAX.Text)
+        form.TextSENDNUM.Text = "2"
+        Assert.Equal("0633333333", form.TextFAX.Text)
     End Sub
 
     <Fact>
@@ -186,13 +193,13 @@ Public Class SendFaxTests
     End Sub
 
     <Fact>
-    Public Sub SendTimeFieldsFallBackWhenOutOfRangeOrEmpty()
+    Public Sub SendTimeFieldsFallBackWhenOutOfRangeEmptyOrNotANumber()
         Dim form = OpenForm()
-        For Each field In {(form.TextO_C_SETYEAR, "0", "1"), (form.TextO_C_SETYEAR, "10000", "1"), (form.TextO_C_SETYEAR, "", "1"),
-                           (form.TextO_C_SETMONTH, "13", "1"), (form.TextO_C_SETMONTH, "", "1"),
-                           (form.TextO_C_SETDAY, "32", "1"), (form.TextO_C_SETDAY, "", "1"),
-                           (form.TextO_C_SETHOUR, "24", "0"), (form.TextO_C_SETHOUR, "", "0"),
-                           (form.TextO_C_SETMINUTE, "60", "0"), (form.TextO_C_SETMINUTE, "", "0"), (form.TextO_C_SETMINUTE, "59", "59")}
+        For Each field In {(form.TextO_C_SETYEAR, "0", "1"), (form.TextO_C_SETYEAR, "10000", "1"), (form.TextO_C_SETYEAR, "", "1"), (form.TextO_C_SETYEAR, "2027x", "1"),
+                           (form.TextO_C_SETMONTH, "13", "1"), (form.TextO_C_SETMONTH, "", "1"), (form.TextO_C_SETMONTH, "x", "1"),
+                           (form.TextO_C_SETDAY, "32", "1"), (form.TextO_C_SETDAY, "", "1"), (form.TextO_C_SETDAY, "x", "1"),
+                           (form.TextO_C_SETHOUR, "24", "0"), (form.TextO_C_SETHOUR, "", "0"), (form.TextO_C_SETHOUR, "x", "0"),
+                           (form.TextO_C_SETMINUTE, "60", "0"), (form.TextO_C_SETMINUTE, "", "0"), (form.TextO_C_SETMINUTE, "x", "0"), (form.TextO_C_SETMINUTE, "59", "59")}
             field.Item1.Text = field.Item2
             Assert.Equal(field.Item3, field.Item1.Text)
         Next
