@@ -2,8 +2,8 @@
  * Stand-in for GetOpenFileNameA of comdlg32.dll, the Windows common dialog library, which this
  * machine lacks. It shows a real file chooser, zenity --file-selection, with lpstrTitle as its
  * title and lpstrInitialDir as its starting folder. The structure follows OPENFILENAME in
- * SendFax.4.vb: Integer fields are 32-bit, String fields are char pointers that Mono hands over
- * as UTF-8.
+ * SendFax.EntryHandlers.vb: Integer fields are 32-bit, String fields are char pointers that Mono
+ * hands over as UTF-8.
  */
 #include <spawn.h>
 #include <stdint.h>
