@@ -42,7 +42,7 @@ Partial Friend Class SendFax
 		End If
 		
 		
-		s_ofnOPENFILE.flags = 2052
+		s_ofnOPENFILE.flags = OFN_HIDEREADONLY Or OFN_PATHMUSTEXIST
 		s_ofnOPENFILE.lStructSize = Len(s_ofnOPENFILE)
 		s_ofnOPENFILE.hwndOwner = OwnerHandle
 		s_ofnOPENFILE.lpstrFileTitle = New String(Chr(0), 256)
