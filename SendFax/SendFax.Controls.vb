@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
-Imports VBPrinter
 Partial Friend Class SendFax
 	Inherits System.Windows.Forms.Form
 #Region "Windows フォーム デザイナで生成されたコード "
